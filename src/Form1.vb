@@ -4,14 +4,15 @@ Imports Microsoft.JScript.GlobalObject
 Public Class Form1
     Public Shared SJV As String = "0.2"
     Dim word() As String
-    Dim wordG As List(Of String)
-    Dim wav As System.Media.SoundPlayer
-    Dim zifu, soengjungzifu As List(Of String)
-    Dim point1, point2, addpointjam, addpointzi, labelpoint As Point
-    Dim labelfont As Font
-    Dim label As List(Of Label)
-    Dim jyutpingLabel As List(Of Label)
-    Dim Slabel As List(Of Label)
+    Dim wordG As New List(Of String)
+    Dim wav As New System.Media.SoundPlayer
+    Dim zifu As New List(Of String), soengjungzifu As New List(Of String)
+    Dim point1, point2, labelpoint As Point
+    Dim addpointjam As New Point(0, 30), addpointzi As New Point(0, 35)
+    Dim labelfont As New Font("宋体", 14.25!)
+    Dim label As New List(Of Label)
+    Dim jyutpingLabel As New List(Of Label)
+    Dim Slabel As New List(Of Label)
     Dim pages, onpage, lastpage, txtlen As Integer
     Dim time As Single
     Dim speakThread As Thread
