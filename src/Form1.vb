@@ -123,6 +123,7 @@ Public Class Form1
     Private Sub inquire()
         ' Clears the reading labels of the previous page before new ones are added.
         siuwai()
+        labelpoint = New Point(15, 100)
         Dim labelI As Integer = 0
         If onpage = pages Then
             For i = wordG.Count - lastpage To wordG.Count - 1 Step 1
@@ -141,6 +142,41 @@ Public Class Form1
                 labelI = labelI + 1
                 getping(wordG(i))
             Next
+        End If
+    End Sub
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If RadioButton1.Checked = True Then
+            word = TextBox1.Text.Select(Function(c) c.ToString()).ToArray()
+            wordG.Clear()
+            wordG.AddRange(word)
+            txtlen = wordG.Count
+            pages = Getpage(txtlen)
+            onpage = 1
+            page.Text = CStr(onpage)
+            ' The row lines of Form1_Paint start just above Label1 and span the lookup side.
+            point1 = New Point(12, 25)
+            point2 = New Point(424, 25)
+            inquire()
+            Me.Invalidate()
+        Else
+            TextBox2.Text = ""
+            For i = 0 To zifu.Count - 2 Step 2
+                If zifu(i) = TextBox1.Text Then TextBox2.Text = zifu(i + 1)
+            Next
+        End If
+    End Sub
+    Private Sub pagenext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pagenext.Click
+        If onpage < pages Then
+            onpage = onpage + 1
+            page.Text = CStr(onpage)
+            inquire()
+        End If
+    End Sub
+    Private Sub black_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles black.Click
+        If onpage > 1 Then
+            onpage = onpage - 1
+            page.Text = CStr(onpage)
+            inquire()
         End If
     End Sub
     Private Sub soengjungjam(ByVal labelindex As Integer, ByVal honzi As String)
