@@ -1,0 +1,2 @@
+Public Class Explain
+End Class
