@@ -153,7 +153,8 @@ Public Class Form1
             pages = Getpage(txtlen)
             onpage = 1
             page.Text = CStr(onpage)
-            ' The row lines of Form1_Paint start just above Label1 and span the lookup side.
+            ' Form1_Paint draws its row lines from here down: in each 70 px row the character stands
+            ' between the lines at +30 and +70, its readings between +70 and +100.
             point1 = New Point(12, 25)
             point2 = New Point(424, 25)
             inquire()
