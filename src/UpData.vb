@@ -6,7 +6,6 @@ Public Class UpData
             Dim address As String = IO.File.ReadAllLines(Application.StartupPath & "\UpData.ini")(0)
             Dim newest As String
             Using client As New Net.WebClient
-                client.Encoding = System.Text.Encoding.UTF8
                 newest = client.DownloadString(address).Split(ControlChars.Lf)(0).Trim()
             End Using
             If Val(newest) > Val(Form1.SJV) Then
