@@ -363,9 +363,12 @@ Public Class Form1
         On Error Resume Next
         If Button3.Text = "朗讀" Then
             ' Reading runs on a separate thread so the form stays responsive during the pauses.
+            ' The text is handed to the thread, which can't read the box. A background thread ends
+            ' with the program when the window is closed during reading.
             speakThread = New Thread(AddressOf longduk)
+            speakThread.IsBackground = True
             Button3.Text = "停止"
-            speakThread.Start()
+            speakThread.Start(TextBox4.Text)
         ElseIf Button3.Text = "停止" Then
             Button3.Text = "朗讀"
             speakThread.Abort()
@@ -388,7 +391,7 @@ Public Class Form1
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim w1 As New Concatenation_Waves.WaveIO
         Dim outwav As New List(Of String)
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Only readings that have a clip under voice are merged. Commas and tokens that cannot be
         ' matched are dropped silently.
         Dim slap2() As String = Split(TextBox4.Text, " ")
@@ -412,8 +415,8 @@ Public Class Form1
     ''' SoundPlayer.Play returns at once and each call stops the clip before it, so the Sleep sets
     ''' the spacing between syllables. A "," token has no clip, so the catch pauses for it instead.
     ''' </summary>
-    Private Sub longduk()
-        Dim slap2() As String = Split(TextBox4.Text, " ")
+    Private Sub longduk(ByVal text As Object)
+        Dim slap2() As String = Split(text, " ")
         For j = 0 To slap2.Count - 1 Step 1
             Try
                 wav.SoundLocation = System.Windows.Forms.Application.StartupPath & "\voice\" & slap2(j) & ".wav"

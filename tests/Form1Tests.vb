@@ -95,6 +95,9 @@ Public Class Form1Tests
             form.RadioButton3.Checked = True
             Click(form.Button3)
             Assert.Equal("停止", form.Button3.Text)
+            ' Closing the window during reading must end the program, not leave the reading running.
+            Dim speakThread As Threading.Thread = GetType(longduk.Form1).GetField("speakThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+            Assert.True(speakThread.IsBackground)
             Dim watch = Stopwatch.StartNew()
             Do While form.Button3.Text = "停止" AndAlso watch.ElapsedMilliseconds < 10000
                 Application.DoEvents()
