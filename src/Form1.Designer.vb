@@ -33,7 +33,7 @@ Partial Class Form1
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.black = New System.Windows.Forms.Label()
+        Me.pageback = New System.Windows.Forms.Label()
         Me.page = New System.Windows.Forms.Label()
         Me.pagenext = New System.Windows.Forms.Label()
         Me.pagenum = New System.Windows.Forms.Label()
@@ -148,16 +148,16 @@ Partial Class Form1
         Me.Label7.Size = New System.Drawing.Size(0, 35)
         Me.Label7.TabIndex = 14
         '
-        'black
+        'pageback
         '
-        Me.black.AutoSize = True
-        Me.black.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.black.ForeColor = System.Drawing.Color.Blue
-        Me.black.Location = New System.Drawing.Point(139, 567)
-        Me.black.Name = "black"
-        Me.black.Size = New System.Drawing.Size(41, 12)
-        Me.black.TabIndex = 15
-        Me.black.Text = "上一頁"
+        Me.pageback.AutoSize = True
+        Me.pageback.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pageback.ForeColor = System.Drawing.Color.Blue
+        Me.pageback.Location = New System.Drawing.Point(139, 567)
+        Me.pageback.Name = "pageback"
+        Me.pageback.Size = New System.Drawing.Size(41, 12)
+        Me.pageback.TabIndex = 15
+        Me.pageback.Text = "上一頁"
         '
         'page
         '
@@ -486,7 +486,7 @@ Partial Class Form1
         Me.Controls.Add(Me.pagenum)
         Me.Controls.Add(Me.pagenext)
         Me.Controls.Add(Me.page)
-        Me.Controls.Add(Me.black)
+        Me.Controls.Add(Me.pageback)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
@@ -530,7 +530,7 @@ Partial Class Form1
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents black As System.Windows.Forms.Label
+    Friend WithEvents pageback As System.Windows.Forms.Label
     Friend WithEvents page As System.Windows.Forms.Label
     Friend WithEvents pagenext As System.Windows.Forms.Label
     Friend WithEvents pagenum As System.Windows.Forms.Label

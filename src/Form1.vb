@@ -173,7 +173,7 @@ Public Class Form1
             inquire()
         End If
     End Sub
-    Private Sub black_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles black.Click
+    Private Sub pageback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pageback.Click
         If onpage > 1 Then
             onpage = onpage - 1
             page.Text = CStr(onpage)

@@ -58,8 +58,8 @@ Public Class Form1Tests
             Assert.Equal({"音", ""}, {form.Label1.Text, form.Label2.Text})
             Dim reading = Assert.Single(Readings(form))
             Assert.Equal(New Point(15, 100), reading.Location)
-            Click(form.black)
-            Click(form.black)
+            Click(form.pageback)
+            Click(form.pageback)
             Assert.Equal("1", form.page.Text)
             Assert.Equal({"歡", "發"}, {form.Label1.Text, form.Label7.Text})
         End Using
