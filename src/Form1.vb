@@ -286,58 +286,58 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        Dim tmp As Integer
-        Dim temp As String = ""
+        Dim lentext As Integer
+        Dim honzi As String = ""
         ' Simplified input is converted to traditional characters first, because the tables are
         ' matched against the converted text.
         Dim Rtxt As String = StrConv(TextBox3.Text, VbStrConv.TraditionalChinese, 1033)
         TextBox4.Text = ""
-        tmp = Len(TextBox3.Text)
-        For i = 0 To tmp - 1 Step 1
-            temp = Mid(Rtxt, i + 1, 1)
+        lentext = Len(TextBox3.Text)
+        For i = 0 To lentext - 1 Step 1
+            honzi = Mid(Rtxt, i + 1, 1)
             ' Two adjacent characters that are single bytes in the default code page are joined
             ' into one token, and the next character is skipped.
-            If System.Text.Encoding.Default.GetByteCount(temp) = 1 And temp <> "㷫" And temp <> "," AndAlso i + 2 <= Rtxt.Length Then
+            If System.Text.Encoding.Default.GetByteCount(honzi) = 1 And honzi <> "㷫" And honzi <> "," AndAlso i + 2 <= Rtxt.Length Then
                 If System.Text.Encoding.Default.GetByteCount(Mid(Rtxt, i + 2, 1)) = 1 Then
-                    temp = temp & Mid(Rtxt, i + 2, 1)
+                    honzi = honzi & Mid(Rtxt, i + 2, 1)
                     i = i + 1
                 End If
             End If
             ' Single digits become Chinese numerals so that they can be found in the character
             ' tables.
-            Select Case temp
+            Select Case honzi
                 Case 1
-                    temp = "一"
+                    honzi = "一"
                 Case 2
-                    temp = "二"
+                    honzi = "二"
                 Case 3
-                    temp = "三"
+                    honzi = "三"
                 Case 4
-                    temp = "四"
+                    honzi = "四"
                 Case 5
-                    temp = "五"
+                    honzi = "五"
                 Case 6
-                    temp = "六"
+                    honzi = "六"
                 Case 7
-                    temp = "七"
+                    honzi = "七"
                 Case 8
-                    temp = "八"
+                    honzi = "八"
                 Case 9
-                    temp = "九"
+                    honzi = "九"
                 Case 0
-                    temp = "零"
+                    honzi = "零"
             End Select
             ' Both comma forms become a "," token. The reading and export code split on spaces and
             ' see it as a separate item.
-            If temp = "," Or temp = "，" Then
+            If honzi = "," Or honzi = "，" Then
                 TextBox4.Text = TextBox4.Text & ", "
-            ElseIf nohadsoengjungdukjam(temp, tmp, i) Then
+            ElseIf nohadsoengjungdukjam(honzi, lentext, i) Then
                 For j = 1 To zifu.Count Step 2
-                    If InStr(zifu(j), temp) Then
+                    If InStr(zifu(j), honzi) Then
                         TextBox4.Text = TextBox4.Text & zifu(j - 1)
                         ' Only the first matching reading is used. No space follows the last
                         ' character.
-                        If i = tmp - 1 Then Exit For
+                        If i = lentext - 1 Then Exit For
                         TextBox4.Text = TextBox4.Text & " "
                         Exit For
                     End If
@@ -389,22 +389,22 @@ Public Class Form1
         End If
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim w1 As New Concatenation_Waves.WaveIO
+        Dim merger As New Concatenation_Waves.WaveIO
         Dim outwav As New List(Of String)
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Only readings that have a clip under voice are merged. Commas and tokens that cannot be
         ' matched are dropped silently.
-        Dim slap2() As String = Split(TextBox4.Text, " ")
-        For j = 0 To slap2.Count - 1 Step 1
+        Dim readings() As String = Split(TextBox4.Text, " ")
+        For j = 0 To readings.Count - 1 Step 1
             Try
-                If IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\voice\" & slap2(j) & ".wav") Then
-                    outwav.Add(System.Windows.Forms.Application.StartupPath & "\voice\" & slap2(j) & ".wav")
+                If IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\voice\" & readings(j) & ".wav") Then
+                    outwav.Add(System.Windows.Forms.Application.StartupPath & "\voice\" & readings(j) & ".wav")
                 End If
             Catch ex As Exception
             End Try
         Next
         Try
-            w1.Merge(outwav, SaveFileDialog1.FileName)
+            merger.Merge(outwav, SaveFileDialog1.FileName)
         Catch ex As Exception
             MsgBox("輸出失敗!請重試", , "提示")
         End Try
@@ -416,14 +416,14 @@ Public Class Form1
     ''' the spacing between syllables. A "," token has no clip, so the catch pauses for it instead.
     ''' </summary>
     Private Sub longduk(ByVal text As Object)
-        Dim slap2() As String = Split(text, " ")
-        For j = 0 To slap2.Count - 1 Step 1
+        Dim readings() As String = Split(text, " ")
+        For j = 0 To readings.Count - 1 Step 1
             Try
-                wav.SoundLocation = System.Windows.Forms.Application.StartupPath & "\voice\" & slap2(j) & ".wav"
+                wav.SoundLocation = System.Windows.Forms.Application.StartupPath & "\voice\" & readings(j) & ".wav"
                 wav.Play()
                 Thread.Sleep(cukdou)
             Catch ex As Exception
-                If slap2(j) = "," Then
+                If readings(j) = "," Then
                     Thread.Sleep(cukdou)
                 End If
             End Try
