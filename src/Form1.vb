@@ -106,11 +106,11 @@ Public Class Form1
         ElseIf len > 7 Then
             If len Mod 7 = 0 Then
                 pagesT = len / 7
-                pagenum.Text = "共:" & CStr(pagesT) & "頁"
+                pagenum.Text = "共:" & pagesT & "頁"
                 lastpage = 7
             Else
                 pagesT = len \ 7 + 1
-                pagenum.Text = "共:" & CStr(pagesT) & "頁"
+                pagenum.Text = "共:" & pagesT & "頁"
                 lastpage = len - (7 * (len \ 7))
             End If
         End If
@@ -216,8 +216,7 @@ Public Class Form1
                 label.ForeColor = Color.Blue
                 label.Cursor = Cursors.Hand
                 label.Text = zifu(i - 1)
-                Dim handler As EventHandler = AddressOf labelclick
-                AddHandler label.Click, handler
+                AddHandler label.Click, AddressOf labelclick
                 Me.Controls.Add(label)
                 labelpoint.X += 62
             End If
